@@ -80,14 +80,14 @@ Public Class EditTests
     End Sub
 
     <Theory>
-    <InlineData("Bold=1; FontName=Arial", "Bold=1;FontName=")>
-    <InlineData("Bold=1", "Bold=1;FontName=")>
-    Public Sub FontPickReplacesTheFontNameEntry(ByVal attrib As String, ByVal expected As String)
+    <InlineData("Bold=1; FontName=Arial")>
+    <InlineData("Bold=1")>
+    Public Sub FontPickReplacesTheFontNameEntry(ByVal attrib As String)
         Using form As frmEdit = Open(MakeObject(eObject.Text))
             Dim fonts As ListBox = CType(form.Controls("lstFont"), ListBox)
             form.Controls("txtAttributes").Text = attrib
             fonts.SelectedIndex = 0
-            Assert.Equal(expected + CStr(fonts.Items(0)), form.Controls("txtAttributes").Text)
+            Assert.Equal("Bold=1;FontName=" + CStr(fonts.Items(0)), form.Controls("txtAttributes").Text)
         End Using
     End Sub
 End Class
