@@ -34,6 +34,7 @@ Public Class frmEdit
         For i As Integer = 0 To font.Families.Length - 1
             Me.lstFont.Items.Add(font.Families(i).Name)
         Next
+        font.Dispose()
         ' The list is filled before the object's values.
         Me.lstFont.SetSelected(0, False)
 
@@ -110,6 +111,7 @@ Public Class frmEdit
                 lblData.Enabled = True
                 lblFormat.Enabled = True
             Case eObject.OLE   'OLE
+                sType = "OLE"
             Case eObject.Custom  'Custom
                 sType = "Custom"
                 txtData.Enabled = True
