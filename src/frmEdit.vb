@@ -130,9 +130,14 @@ Public Class frmEdit
     End Sub
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        ' Dirty is set before the conversions, so if CDbl throws on text that is not a number,
-        ' Dirty is already True and any field written before it has changed.
+        ' Every box is checked before anything is written, so text that is not a number keeps the
+        ' dialog open with the object and Dirty as they were.
+        If Not (IsNumeric(txtX.Text) AndAlso IsNumeric(txtY.Text) AndAlso IsNumeric(txtW.Text) AndAlso IsNumeric(txtH.Text)) Then
+            MsgBox("X, Y, W and H must be numbers.", MsgBoxStyle.Exclamation)
+            Return
+        End If
         m_bDirty = True
+        m_obj.Name = txtName.Text
         m_obj.X = CDbl(txtX.Text)
         m_obj.Y = CDbl(txtY.Text)
         m_obj.W = CDbl(txtW.Text)

@@ -52,6 +52,7 @@ Public Class EditTests
     Public Sub OkWritesTheFieldsBackToTheObject()
         Dim obj As CObject = MakeObject(eObject.Table)
         Using form As frmEdit = Open(obj)
+            form.Controls("txtName").Text = "Box2"
             form.Controls("txtX").Text = "5"
             form.Controls("txtY").Text = "6"
             form.Controls("txtW").Text = "70"
@@ -63,7 +64,33 @@ Public Class EditTests
             Assert.True(form.Dirty)
         End Using
         Assert.Equal({5.0, 6.0, 70.0, 80.0}, {obj.X, obj.Y, obj.W, obj.H})
-        Assert.Equal({"World", "#", "Italic=1"}, {obj.Data, obj.Format, obj.Attrib})
+        Assert.Equal({"Box2", "World", "#", "Italic=1"}, {obj.Name, obj.Data, obj.Format, obj.Attrib})
+    End Sub
+
+    <Fact>
+    Public Sub OkWithANonNumberWarnsAndChangesNothing()
+        Dim obj As CObject = MakeObject(eObject.Table)
+        Using edit As frmEdit = Open(obj), closer As New Timer With {.Interval = 200}
+            Dim warned As Boolean = False
+            AddHandler closer.Tick, Sub()
+                                        For Each shown As Form In Application.OpenForms
+                                            If shown IsNot edit Then
+                                                warned = True
+                                                shown.Close()
+                                                Exit For
+                                            End If
+                                        Next
+                                    End Sub
+            edit.Controls("txtName").Text = "Box2"
+            edit.Controls("txtY").Text = ""
+            closer.Start()
+            CType(edit.Controls("btnOK"), Button).PerformClick()
+            Assert.True(warned)
+            Assert.False(edit.Dirty)
+            Assert.True(edit.Visible)
+        End Using
+        Assert.Equal("Box1", obj.Name)
+        Assert.Equal(2.0, obj.Y)
     End Sub
 
     <Fact>
