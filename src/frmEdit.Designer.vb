@@ -24,7 +24,7 @@ Partial Class frmEdit
     Friend WithEvents txtW As System.Windows.Forms.TextBox
     Friend WithEvents lblH As System.Windows.Forms.Label
     Friend WithEvents txtH As System.Windows.Forms.TextBox
-    Friend WithEvents lablName As System.Windows.Forms.Label
+    Friend WithEvents lblName As System.Windows.Forms.Label
     Friend WithEvents lblData As System.Windows.Forms.Label
     Friend WithEvents txtData As System.Windows.Forms.TextBox
     Friend WithEvents lblAttributes As System.Windows.Forms.Label
@@ -43,7 +43,7 @@ Partial Class frmEdit
         Me.lstFont = New System.Windows.Forms.ListBox
         Me.lblFont = New System.Windows.Forms.Label
         Me.txtName = New System.Windows.Forms.TextBox
-        Me.lablName = New System.Windows.Forms.Label
+        Me.lblName = New System.Windows.Forms.Label
         Me.lblX = New System.Windows.Forms.Label
         Me.txtX = New System.Windows.Forms.TextBox
         Me.lblY = New System.Windows.Forms.Label
@@ -88,14 +88,14 @@ Partial Class frmEdit
         Me.txtName.TabIndex = 0
         Me.txtName.Text = ""
         '
-        'lablName
+        'lblName
         '
-        Me.lablName.AutoSize = True
-        Me.lablName.Location = New System.Drawing.Point(28, 48)
-        Me.lablName.Name = "lablName"
-        Me.lablName.Size = New System.Drawing.Size(38, 16)
-        Me.lablName.TabIndex = 7
-        Me.lablName.Text = "Name:"
+        Me.lblName.AutoSize = True
+        Me.lblName.Location = New System.Drawing.Point(28, 48)
+        Me.lblName.Name = "lblName"
+        Me.lblName.Size = New System.Drawing.Size(38, 16)
+        Me.lblName.TabIndex = 7
+        Me.lblName.Text = "Name:"
         '
         'lblX
         '
@@ -253,7 +253,7 @@ Partial Class frmEdit
         Me.Controls.Add(Me.txtY)
         Me.Controls.Add(Me.lblX)
         Me.Controls.Add(Me.txtX)
-        Me.Controls.Add(Me.lablName)
+        Me.Controls.Add(Me.lblName)
         Me.Controls.Add(Me.txtName)
         Me.Controls.Add(Me.lblFont)
         Me.Controls.Add(Me.lstFont)
