@@ -30,11 +30,11 @@ Public Class frmEdit
 
 #Region " Form Load "
     Private Sub frmEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim font As New System.Drawing.Text.InstalledFontCollection
-        For i As Integer = 0 To font.Families.Length - 1
-            Me.lstFont.Items.Add(font.Families(i).Name)
+        Dim installedFonts As New InstalledFontCollection
+        For i As Integer = 0 To installedFonts.Families.Length - 1
+            Me.lstFont.Items.Add(installedFonts.Families(i).Name)
         Next
-        font.Dispose()
+        installedFonts.Dispose()
         ' The list is filled before the object's values.
         Me.lstFont.SetSelected(0, False)
 
