@@ -55,7 +55,6 @@ Public Class frmEdit
         txtData.Text = m_obj.Data
         txtAttributes.Text = m_obj.Attrib
         txtFormat.Text = m_obj.Format
-        txtAttributes.Text = m_obj.Attrib
         ' Every optional field is first disabled or hidden, and the Select below turns on only
         ' what suits the kind, so a kind with no case keeps all of them off.
         txtData.Enabled = False
