@@ -152,12 +152,12 @@ Public Class frmEdit
     ''' becomes "Bold=1;FontName=Tahoma".
     ''' </summary>
     Private Sub lstFont_SelectedIndexChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles lstFont.SelectedIndexChanged
-        Dim Font As String = CStr(Me.lstFont.SelectedItem)
+        Dim sFont As String = CStr(Me.lstFont.SelectedItem)
         Dim sAttrib As String = txtAttributes.Text
         If sAttrib.IndexOf("FontName") >= 0 Then
             sAttrib = RemoveAttribKey(sAttrib, "FontName")
         End If
-        sAttrib = sAttrib + ";" + "FontName=" + Font
+        sAttrib = sAttrib + ";FontName=" + sFont
         txtAttributes.Text = sAttrib
     End Sub
 
