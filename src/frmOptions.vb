@@ -1,5 +1,5 @@
 Public Class frmOptions
-#Region "Member Varaibles"
+#Region "Member Variables"
     Private m_bDirty As Boolean
 #End Region
 
